@@ -1,8 +1,3 @@
-Imports System.Reflection
-Imports System.Windows.Forms
-Imports WindowsApplication1
-Imports Xunit
-
 Public Class Form1Tests
 
     <Fact>
