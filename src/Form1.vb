@@ -5,13 +5,13 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim szout(200) As Byte
         Dim poutsize As Integer = 0
-        Dim ssss, xxxx As String
-        ssss = Microsoft.VisualBasic.Left(TextBox1.Text, 1)
+        Dim drive, serial As String
+        drive = Microsoft.VisualBasic.Left(TextBox1.Text, 1)
         ' Passing szout(0) ByRef hands the native call the start of the 201-byte buffer. An empty
         ' drive box makes Asc throw.
-        GetDiskSerialNumber1(CByte(Asc(ssss)), szout(0), poutsize)
-        xxxx = System.Text.Encoding.ASCII.GetString(szout)
-        TextBox2.Text = poutsize & ":" & Trim(xxxx)
+        GetDiskSerialNumber1(CByte(Asc(drive)), szout(0), poutsize)
+        serial = System.Text.Encoding.ASCII.GetString(szout)
+        TextBox2.Text = poutsize & ":" & Trim(serial)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
