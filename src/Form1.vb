@@ -16,18 +16,18 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim szuser(), szreg() As Byte
-        Dim strtemp1, strtemp2 As String
-        Dim uselen, reglen As Integer
+        Dim userid, regid As String
+        Dim userlen, reglen As Integer
 
-        strtemp1 = TextBox3.Text
-        szuser = System.Text.Encoding.ASCII.GetBytes(strtemp1)
+        userid = TextBox3.Text
+        szuser = System.Text.Encoding.ASCII.GetBytes(userid)
         ' ASCII encoding yields one byte per character, so the character count equals the byte
         ' count sent.
-        uselen = strtemp1.Length
+        userlen = userid.Length
 
-        strtemp2 = TextBox4.Text
-        szreg = System.Text.Encoding.ASCII.GetBytes(strtemp2)
-        reglen = strtemp2.Length
-        DoReg(szuser, uselen, szreg, reglen)
+        regid = TextBox4.Text
+        szreg = System.Text.Encoding.ASCII.GetBytes(regid)
+        reglen = regid.Length
+        DoReg(szuser, userlen, szreg, reglen)
     End Sub
 End Class
